@@ -56,7 +56,7 @@ Partial Class Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.BackgroundImage = Global.Error_871.My.Resources.Resources._3F_3F_3F_3F_3F_3F_3F__3F_3F_3F_3F__3F_3F_3F_3F_3F_3F_3F_3F_3F_3F_3F_error_437
+        Me.BackgroundImage = Global.Error_871.My.Resources.Resources.Background_error_437
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ClientSize = New System.Drawing.Size(800, 450)
         Me.Controls.Add(Me.PictureBox1)

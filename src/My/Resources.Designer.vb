@@ -20,9 +20,9 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property _3F_3F_3F_3F_3F_3F_3F__3F_3F_3F_3F__3F_3F_3F_3F_3F_3F_3F_3F_3F_3F_3F_error_437() As Global.System.Drawing.Bitmap
+        Friend ReadOnly Property Background_error_437() As Global.System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_3F_3F_3F_3F_3F_3F_3F__3F_3F_3F_3F__3F_3F_3F_3F_3F_3F_3F_3F_3F_3F_3F_error_437"), Global.System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("Background_error_437"), Global.System.Drawing.Bitmap)
             End Get
         End Property
 
